@@ -38,8 +38,8 @@ Public Class Form1Tests
 
     ' The whole minutes between the dispatch time and the clock at a moment, seconds dropped.
     Private Shared Function Minutes(dispatch As String, moment As Date) As String
-        Dim now As New TimeSpan(moment.Hour, moment.Minute, moment.Second)
-        Return CStr(Math.Floor(Math.Abs((now - CDate(dispatch).TimeOfDay).TotalMinutes)))
+        Dim clock As New TimeSpan(moment.Hour, moment.Minute, moment.Second)
+        Return CStr(Math.Floor(Math.Abs((clock - CDate(dispatch).TimeOfDay).TotalMinutes)))
     End Function
 
     ' Types the dispatch time, presses INICIAR and lets the timer tick; the count then shows the
