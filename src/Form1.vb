@@ -39,6 +39,9 @@ Public Class Form1
         'para ignorar cuando el valor de un objeto no en correcto al hacer una comparación
         On Error Resume Next
         'para la hora de partida
+        ' A dispatch time that is not a time (empty or partly typed) would convert as midnight, so
+        ' the count is left as it is.
+        If Not IsDate(TXTRESTA.Text) Then Exit Sub
         Dim restap1 As Date = TXTRESTA.Text
         On Error Resume Next
         'sacamos los resultados, la diferencia de tiempo entre la hora de partida

@@ -90,10 +90,13 @@ Public Class Form1Tests
         Assert.Equal("0", Find(Of Label)("LBTIEMPOS1").Text)
     End Sub
 
-    ' A dispatch time that is not a time is passed over without an error, so the count is from midnight.
+    ' A dispatch time that is not a time, such as one partly typed, is not counted from midnight.
     <Fact>
-    Public Sub ADispatchTimeThatIsNoTimeCountsFromMidnight()
+    Public Sub ADispatchTimeThatIsNoTimeLeavesTheCount()
         Open()
-        StartAndTick("abc", "00:00")
+        Find(Of TextBox)("TXTRESTA").Text = "18:"
+        Find(Of Button)("Button1").PerformClick()
+        Pump(500)
+        Assert.Equal("0", Find(Of Label)("LBTIEMPOS1").Text)
     End Sub
 End Class
