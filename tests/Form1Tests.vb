@@ -43,14 +43,14 @@ Public Class Form1Tests
     End Function
 
     ' Types the dispatch time, presses INICIAR and lets the timer tick; the count then shows the
-    ' minutes from the given time as of a moment between the two clock readings, so either is taken.
-    Private Sub StartAndTick(typed As String, countedFrom As String)
-        Find(Of TextBox)("TXTRESTA").Text = typed
+    ' minutes from that time as of a moment between the two clock readings, so either is taken.
+    Private Sub StartAndTick(dispatch As String)
+        Find(Of TextBox)("TXTRESTA").Text = dispatch
         Dim before As Date = Date.Now
         Find(Of Button)("Button1").PerformClick()
         Pump(500)
         Dim after As Date = Date.Now
-        Assert.Contains(Find(Of Label)("LBTIEMPOS1").Text, {Minutes(countedFrom, before), Minutes(countedFrom, after)})
+        Assert.Contains(Find(Of Label)("LBTIEMPOS1").Text, {Minutes(dispatch, before), Minutes(dispatch, after)})
     End Sub
 
     <Fact>
@@ -72,7 +72,7 @@ Public Class Form1Tests
     Public Sub IniciarCountsTheMinutesFromTheDispatchTime(offsetMinutes As Integer)
         Open()
         Dim dispatch As String = DispatchTime(offsetMinutes)
-        StartAndTick(dispatch, dispatch)
+        StartAndTick(dispatch)
         Assert.False(Find(Of Button)("Button1").Visible)
         Assert.True(Find(Of Button)("Button2").Visible)
     End Sub
@@ -81,7 +81,7 @@ Public Class Form1Tests
     Public Sub DetenerStopsTheCountAndResetsIt()
         Open()
         Dim dispatch As String = DispatchTime(-95)
-        StartAndTick(dispatch, dispatch)
+        StartAndTick(dispatch)
         Find(Of Button)("Button2").PerformClick()
         Assert.Equal("0", Find(Of Label)("LBTIEMPOS1").Text)
         Assert.False(Find(Of Button)("Button2").Visible)
