@@ -53,12 +53,8 @@ Public Class Form1
             ' dropped.
             Dim hsresultado1 As Integer = Hour(SegundosFormateadosHoras(HR1))
             Dim minres1 As Integer = Minute(SegundosFormateadosHoras(HR1))
-            Dim res1 As Integer
-            res1 = hsresultado1 * 60
-            Dim resfinal1 As Integer
-            resfinal1 = res1 + minres1
 
-            LBTIEMPOS1.Text = resfinal1
+            LBTIEMPOS1.Text = hsresultado1 * 60 + minres1
 
         End If
 
@@ -67,12 +63,8 @@ Public Class Form1
             Dim HR1 As Integer = DateDiff(DateInterval.Second, HACTUAL1, restap1)
             Dim hsresultado1 As Integer = Hour(SegundosFormateadosHoras(HR1))
             Dim minres1 As Integer = Minute(SegundosFormateadosHoras(HR1))
-            Dim res1 As Integer
-            res1 = hsresultado1 * 60
-            Dim resfinal1 As Integer
-            resfinal1 = res1 + minres1
 
-            LBTIEMPOS1.Text = resfinal1
+            LBTIEMPOS1.Text = hsresultado1 * 60 + minres1
 
         End If
     End Sub
