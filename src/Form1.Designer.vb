@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.RELOJ = New System.Windows.Forms.Label()
-        Me.HACTUAL1 = New System.Windows.Forms.GroupBox()
+        Me.HDESPACHO1 = New System.Windows.Forms.GroupBox()
         Me.TXTRESTA = New System.Windows.Forms.TextBox()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -33,7 +33,7 @@ Partial Class Form1
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.LBACTUAL = New System.Windows.Forms.Label()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.HACTUAL1.SuspendLayout()
+        Me.HDESPACHO1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.SuspendLayout()
@@ -51,16 +51,16 @@ Partial Class Form1
         Me.RELOJ.Text = "RELOJ"
         Me.RELOJ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'HACTUAL1
+        'HDESPACHO1
         '
-        Me.HACTUAL1.Controls.Add(Me.TXTRESTA)
-        Me.HACTUAL1.ForeColor = System.Drawing.SystemColors.ButtonFace
-        Me.HACTUAL1.Location = New System.Drawing.Point(12, 46)
-        Me.HACTUAL1.Name = "HACTUAL1"
-        Me.HACTUAL1.Size = New System.Drawing.Size(140, 78)
-        Me.HACTUAL1.TabIndex = 1
-        Me.HACTUAL1.TabStop = False
-        Me.HACTUAL1.Text = "HORA DE DESPACHO"
+        Me.HDESPACHO1.Controls.Add(Me.TXTRESTA)
+        Me.HDESPACHO1.ForeColor = System.Drawing.SystemColors.ButtonFace
+        Me.HDESPACHO1.Location = New System.Drawing.Point(12, 46)
+        Me.HDESPACHO1.Name = "HDESPACHO1"
+        Me.HDESPACHO1.Size = New System.Drawing.Size(140, 78)
+        Me.HDESPACHO1.TabIndex = 1
+        Me.HDESPACHO1.TabStop = False
+        Me.HDESPACHO1.Text = "HORA DE DESPACHO"
         '
         'TXTRESTA
         '
@@ -156,14 +156,14 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(492, 450)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.HACTUAL1)
+        Me.Controls.Add(Me.HDESPACHO1)
         Me.Controls.Add(Me.RELOJ)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Name = "Form1"
         Me.Text = "Form1"
-        Me.HACTUAL1.ResumeLayout(False)
-        Me.HACTUAL1.PerformLayout()
+        Me.HDESPACHO1.ResumeLayout(False)
+        Me.HDESPACHO1.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
@@ -172,7 +172,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents RELOJ As Label
-    Friend WithEvents HACTUAL1 As GroupBox
+    Friend WithEvents HDESPACHO1 As GroupBox
     Friend WithEvents Timer1 As Timer
     Friend WithEvents TXTRESTA As TextBox
     Friend WithEvents GroupBox1 As GroupBox
